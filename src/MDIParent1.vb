@@ -43,7 +43,7 @@ Public Class MDIParent1
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Dim frm As New internetcrap
         frm.MdiParent = Me
         frm.Show()
@@ -83,9 +83,7 @@ Public Class MDIParent1
         frms.Show()
     End Sub
     Private Sub clockTimer_Tick(sender As Object, e As EventArgs) Handles clockTimer.Tick
-        ' TimeOfDay.ToString() uses the TimeSpan format, so 2:05:09.5 PM shows as
-        ' "14:05:09.5000000", 24-hour with seven fraction digits.
-        TimeTaskbar.Text = Now.TimeOfDay.ToString()
+        TimeTaskbar.Text = Now.ToLongTimeString()
     End Sub
 
     Private Sub FreeRobuxGeneratorWorking2023ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FreeRobuxGeneratorWorking2023ToolStripMenuItem.Click
