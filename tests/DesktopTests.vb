@@ -140,4 +140,18 @@ Public Class DesktopTests
         Assert.That(Dismiss(AddressOf activation.ActivateButton.PerformClick), [Is].EqualTo("Invalid product key"))
         Assert.That(desktop.Label1.Visible, [Is].True)
     End Sub
+
+    <Test>
+    Public Sub CancelInADialogChangesNothing()
+        Dim cancel As Action(Of Form) = Sub(d) CType(Descendants(d).First(Function(c) TypeOf c Is Button AndAlso c.Text = "Cancel"), Button).PerformClick()
+        desktop.NotepadToolStripMenuItem.PerformClick()
+        Dim notepad = Child(Of NotepadProgram)()
+        notepad.TextBox1.Text = "kept"
+        Answer(AddressOf notepad.OpenToolStripMenuItem.PerformClick, cancel)
+        Assert.That(notepad.TextBox1.Text, [Is].EqualTo("kept"))
+        Dim wallpaper = desktop.BackgroundImage
+        desktop.SettingsToolStripMenuItem.PerformClick()
+        Answer(AddressOf Child(Of settings)().WallpaperButton.PerformClick, cancel)
+        Assert.That(desktop.BackgroundImage, [Is].SameAs(wallpaper))
+    End Sub
 End Class
