@@ -41,9 +41,12 @@ Public Class DesktopTests
 
     ''' <summary>Types a path into a file dialog's "File name" box and confirms it.</summary>
     Private Shared Sub Choose(dialog As Form, path As String)
-        Dim all = Descendants(dialog)
-        all.Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First().Text = path
-        CType(all.First(Function(c) TypeOf c Is Button AndAlso (c.Text = "Open" OrElse c.Text = "Save")), Button).PerformClick()
+        Descendants(dialog).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First().Text = path
+        Press(dialog, "Open", "Save")
+    End Sub
+
+    Private Shared Sub Press(dialog As Form, ParamArray captions() As String)
+        CType(Descendants(dialog).First(Function(c) TypeOf c Is Button AndAlso captions.Contains(c.Text)), Button).PerformClick()
     End Sub
 
     Private Shared Function Descendants(parent As Control) As List(Of Control)
@@ -143,7 +146,7 @@ Public Class DesktopTests
 
     <Test>
     Public Sub CancelInADialogChangesNothing()
-        Dim cancel As Action(Of Form) = Sub(d) CType(Descendants(d).First(Function(c) TypeOf c Is Button AndAlso c.Text = "Cancel"), Button).PerformClick()
+        Dim cancel As Action(Of Form) = Sub(d) Press(d, "Cancel")
         desktop.NotepadToolStripMenuItem.PerformClick()
         Dim notepad = Child(Of NotepadProgram)()
         notepad.TextBox1.Text = "kept"
