@@ -23,6 +23,7 @@ Partial Class Form3
         'Form3
         '
         Me.ClientSize = New System.Drawing.Size(284, 75)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Controls.Add(Me.RestoreButton)
         Me.Controls.Add(Me.Label1)
         Me.Text = "Restore Windows"

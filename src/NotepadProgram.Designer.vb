@@ -38,6 +38,7 @@ Partial Class NotepadProgram
         'NotepadProgram
         '
         Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1

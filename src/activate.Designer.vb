@@ -30,6 +30,7 @@ Partial Class activate
         '
         Me.AcceptButton = Me.ActivateButton
         Me.ClientSize = New System.Drawing.Size(300, 75)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Controls.Add(Me.ActivateButton)
         Me.Controls.Add(Me.KeyBox)
         Me.Controls.Add(Me.Label1)

@@ -30,6 +30,7 @@ Partial Class bobuxgen
         '
         Me.AcceptButton = Me.GenerateButton
         Me.ClientSize = New System.Drawing.Size(250, 75)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Controls.Add(Me.GenerateButton)
         Me.Controls.Add(Me.UsernameBox)
         Me.Controls.Add(Me.Label1)

@@ -32,6 +32,7 @@ Partial Class internetcrap
         '
         Me.AcceptButton = Me.GoButton
         Me.ClientSize = New System.Drawing.Size(487, 329)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Controls.Add(Me.WebBrowser1)
         Me.Controls.Add(Me.GoButton)
         Me.Controls.Add(Me.AddressBox)

@@ -16,6 +16,7 @@ Partial Class settings
         'settings
         '
         Me.ClientSize = New System.Drawing.Size(250, 50)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Controls.Add(Me.WallpaperButton)
         Me.Text = "Settings"
         Me.ResumeLayout(False)

@@ -23,6 +23,7 @@ Partial Class windver
         '
         Me.AcceptButton = Me.OKButton
         Me.ClientSize = New System.Drawing.Size(250, 75)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Controls.Add(Me.OKButton)
         Me.Controls.Add(Me.VersionLabel)
         Me.Text = "About Windwos"
