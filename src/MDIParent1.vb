@@ -59,7 +59,7 @@ Public Class MDIParent1
         fsm.Show()
     End Sub
 
-    Private Sub CommandPromptToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WindwosMediaPlayerToolStripMenuItem.Click
+    Private Sub WindwosMediaPlayerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WindwosMediaPlayerToolStripMenuItem.Click
         MsgBox("Windwos Media player is currently broke, it throws an Exception Unhandled error when opening a file. Rip 💀", MsgBoxStyle.Critical, "WMP is broke")
     End Sub
 
