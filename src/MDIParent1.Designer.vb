@@ -33,7 +33,7 @@ Partial Class MDIParent1
         Me.MicrosoftInternetCrapToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NotepadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WindwosMediaPlayerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MicrosoftSeDgeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GoogolKhromiumToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FreeRobuxGeneratorWorking2023ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutWindwosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
@@ -91,7 +91,7 @@ Partial Class MDIParent1
         '
         'ProgramsToolStripMenuItem
         '
-        Me.ProgramsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MicrosoftInternetCrapToolStripMenuItem, Me.NotepadToolStripMenuItem, Me.WindwosMediaPlayerToolStripMenuItem, Me.MicrosoftSeDgeToolStripMenuItem, Me.FreeRobuxGeneratorWorking2023ToolStripMenuItem, Me.AboutWindwosToolStripMenuItem})
+        Me.ProgramsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MicrosoftInternetCrapToolStripMenuItem, Me.NotepadToolStripMenuItem, Me.WindwosMediaPlayerToolStripMenuItem, Me.GoogolKhromiumToolStripMenuItem, Me.FreeRobuxGeneratorWorking2023ToolStripMenuItem, Me.AboutWindwosToolStripMenuItem})
         Me.ProgramsToolStripMenuItem.Image = CType(resources.GetObject("ProgramsToolStripMenuItem.Image"), System.Drawing.Image)
         Me.ProgramsToolStripMenuItem.Name = "ProgramsToolStripMenuItem"
         Me.ProgramsToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
@@ -118,12 +118,12 @@ Partial Class MDIParent1
         Me.WindwosMediaPlayerToolStripMenuItem.Size = New System.Drawing.Size(257, 22)
         Me.WindwosMediaPlayerToolStripMenuItem.Text = "Windwos Media Player"
         '
-        'MicrosoftSeDgeToolStripMenuItem
+        'GoogolKhromiumToolStripMenuItem
         '
-        Me.MicrosoftSeDgeToolStripMenuItem.Enabled = False
-        Me.MicrosoftSeDgeToolStripMenuItem.Name = "MicrosoftSeDgeToolStripMenuItem"
-        Me.MicrosoftSeDgeToolStripMenuItem.Size = New System.Drawing.Size(257, 22)
-        Me.MicrosoftSeDgeToolStripMenuItem.Text = "Googol Khromium (W.I.P)"
+        Me.GoogolKhromiumToolStripMenuItem.Enabled = False
+        Me.GoogolKhromiumToolStripMenuItem.Name = "GoogolKhromiumToolStripMenuItem"
+        Me.GoogolKhromiumToolStripMenuItem.Size = New System.Drawing.Size(257, 22)
+        Me.GoogolKhromiumToolStripMenuItem.Text = "Googol Khromium (W.I.P)"
         '
         'FreeRobuxGeneratorWorking2023ToolStripMenuItem
         '
@@ -250,7 +250,7 @@ Partial Class MDIParent1
     Friend WithEvents NotepadToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents WindwosMediaPlayerToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents clockTimer As Windows.Forms.Timer
-    Friend WithEvents MicrosoftSeDgeToolStripMenuItem As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoogolKhromiumToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripButton1 As Windows.Forms.ToolStripButton
     Friend WithEvents TimeTaskbar As Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripButton2 As Windows.Forms.ToolStripButton

@@ -77,7 +77,7 @@ Public Class MDIParent1
     ''' <summary>
     ''' The designer leaves this item disabled, so this runs only once Enabled is set True.
     ''' </summary>
-    Private Sub MicrosoftSeDgeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MicrosoftSeDgeToolStripMenuItem.Click
+    Private Sub GoogolKhromiumToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GoogolKhromiumToolStripMenuItem.Click
         Dim frms As New khrome
         frms.MdiParent = Me
         frms.Show()
