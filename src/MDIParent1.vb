@@ -14,9 +14,9 @@ Public Class MDIParent1
     Private Sub RestoreWindowsToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles RestoreWindowsToolStripMenuItem.Click
         ' Each click makes a new form, so repeated clicks open more windows; MdiParent is set
         ' before Show to keep it inside this window.
-        Dim form2 As New Form3
-        form2.MdiParent = Me
-        form2.Show()
+        Dim frm As New Form3
+        frm.MdiParent = Me
+        frm.Show()
     End Sub
 
     Private Sub MicrosoftInternetCrapToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MicrosoftInternetCrapToolStripMenuItem.Click
@@ -54,9 +54,9 @@ Public Class MDIParent1
     End Sub
 
     Private Sub NotepadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NotepadToolStripMenuItem.Click
-        Dim fsm As New NotepadProgram
-        fsm.MdiParent = Me
-        fsm.Show()
+        Dim frm As New NotepadProgram
+        frm.MdiParent = Me
+        frm.Show()
     End Sub
 
     Private Sub WindwosMediaPlayerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WindwosMediaPlayerToolStripMenuItem.Click
@@ -64,9 +64,9 @@ Public Class MDIParent1
     End Sub
 
     Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
-        Dim frmc As New settings
-        frmc.MdiParent = Me
-        frmc.Show()
+        Dim frm As New settings
+        frm.MdiParent = Me
+        frm.Show()
     End Sub
 
     Private Sub LogOutToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -78,9 +78,9 @@ Public Class MDIParent1
     ''' The designer leaves this item disabled, so this runs only once Enabled is set True.
     ''' </summary>
     Private Sub GoogolKhromiumToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GoogolKhromiumToolStripMenuItem.Click
-        Dim frms As New khrome
-        frms.MdiParent = Me
-        frms.Show()
+        Dim frm As New khrome
+        frm.MdiParent = Me
+        frm.Show()
     End Sub
     Private Sub clockTimer_Tick(sender As Object, e As EventArgs) Handles clockTimer.Tick
         TimeTaskbar.Text = Now.ToLongTimeString()
